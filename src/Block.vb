@@ -1,0 +1,6 @@
+''' <summary>
+''' Has no members, so an instance holds no state.
+''' </summary>
+Public Class Block
+
+End Class
